@@ -452,6 +452,11 @@ Public Class vtimermain
 
     Dim IsDragging As Boolean = False
 
+    Private Sub piccircle_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ' Where on the picture the drag began, which piccircle_MouseMove keeps under the cursor.
+        ClickedPoint = New Point(e.X, e.Y)
+    End Sub
+
     Private Sub piccircle_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles piccircle.MouseUp
         IsDragging = False
     End Sub

@@ -1,0 +1,35 @@
+''' <summary>
+''' The larger preview of a built-in picture that the images dialog shows while the mouse rests
+''' on one. The picture box takes the size of its image.
+''' </summary>
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Public Class picprev
+    Inherits System.Windows.Forms.Form
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.pb = New System.Windows.Forms.PictureBox()
+        CType(Me.pb, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'pb
+        '
+        Me.pb.Location = New System.Drawing.Point(0, 0)
+        Me.pb.Name = "pb"
+        Me.pb.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        '
+        'picprev
+        '
+        Me.Controls.Add(Me.pb)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.Name = "picprev"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
+        Me.TopMost = True
+        CType(Me.pb, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents pb As System.Windows.Forms.PictureBox
+
+End Class
