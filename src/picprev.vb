@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The larger preview of a built-in picture that the images dialog shows while the mouse rests
-''' on one. The picture box takes the size of its image.
+''' on one. The picture box takes the size of its image, and the form the size of the box.
 ''' </summary>
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Public Class picprev
@@ -15,11 +15,14 @@ Public Class picprev
         'pb
         '
         Me.pb.Location = New System.Drawing.Point(0, 0)
+        Me.pb.Margin = New System.Windows.Forms.Padding(0)
         Me.pb.Name = "pb"
         Me.pb.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
         '
         'picprev
         '
+        Me.AutoSize = True
+        Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.Controls.Add(Me.pb)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "picprev"

@@ -184,8 +184,9 @@ Public Class vtimermain
 
         Me.Size = My.Settings.windowsize
         ' A saved location with either coordinate at 0 counts as unset, and the form keeps its
-        ' CenterScreen start.
+        ' CenterScreen start. Otherwise the start is manual, or Mono centres the form after Load.
         If Not My.Settings.windowloc.X = 0 And Not My.Settings.windowloc.Y = 0 Then
+            Me.StartPosition = FormStartPosition.Manual
             Me.Location = My.Settings.windowloc
 
         End If
