@@ -3,7 +3,6 @@ Public Class images
     Private selimg As String
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
 
-        Me.DialogResult = Windows.Forms.DialogResult.OK
         ' Every control in Panel1 must be a RadioButton, or this cast throws.
         For Each rbttn As RadioButton In Panel1.Controls
             If rbttn.Checked Then
@@ -14,6 +13,8 @@ Public Class images
                 Exit For
             End If
         Next
+        ' Set after the choice is handed on: Mono closes, and so disposes, the dialog at once.
+        Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
 
     End Sub
