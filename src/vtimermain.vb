@@ -358,9 +358,10 @@ Public Class vtimermain
             End If
             ' A timer hidden in the tray is brought back when it runs out.
             If Me.WindowState = FormWindowState.Minimized Then
-                tray.Visible = False
+                ' The tray icon goes last: Mono shows a minimized window minimized, and Resize must not hide it.
                 Me.Show()
                 Me.WindowState = FormWindowState.Normal
+                tray.Visible = False
             End If
             Dim e1 As New System.Windows.Forms.MouseEventArgs(Windows.Forms.MouseButtons.Left, 0, 0, 0, 0)
             ' If the controls were hidden, the simulated left click shows them again for the next
@@ -512,8 +513,8 @@ Public Class vtimermain
             fixratio()
         End If
         ' Minimizing hides the form and leaves only the tray icon. tray_MouseClick or Open
-        ' reverses this.
-        If Me.WindowState = FormWindowState.Minimized Then
+        ' reverses this, and while it does the icon is still there.
+        If Me.WindowState = FormWindowState.Minimized And tray.Visible = False Then
             Me.Hide()
             tray.Text = Me.Text
             tray.Visible = True
@@ -719,16 +720,18 @@ Public Class vtimermain
 
     Private Sub tray_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles tray.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Left Then
-            tray.Visible = False
+            ' The tray icon goes last: Mono shows a minimized window minimized, and Resize must not hide it.
             Me.Show()
             Me.WindowState = FormWindowState.Normal
+            tray.Visible = False
         End If
     End Sub
 
     Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
-        tray.Visible = False
+        ' The tray icon goes last: Mono shows a minimized window minimized, and Resize must not hide it.
         Me.Show()
         Me.WindowState = FormWindowState.Normal
+        tray.Visible = False
     End Sub
 
     Private Sub OptionsToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionsToolStripMenuItem3.Click

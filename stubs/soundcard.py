@@ -10,10 +10,7 @@ import struct
 import sys
 import time
 
-try:
-    fcntl.fcntl(0, 1031, 4096)  # F_SETPIPE_SZ: keep little unplayed sound in the pipe
-except OSError:
-    pass
+small_pipe = False
 src = sys.stdin.buffer
 header = src.read(44)
 byte_rate = max(struct.unpack("<I", header[28:32])[0], 1) if len(header) == 44 else 1
@@ -26,4 +23,9 @@ with open(sys.argv[1], "ab") as out:
         out.write(data)
         out.flush()
         written += len(data)
+        if not small_pipe:  # F_SETPIPE_SZ, once the pipe holds little: keep the player near the pace
+            try:
+                small_pipe = fcntl.fcntl(0, 1031, 4096) > 0
+            except OSError:
+                pass
         time.sleep(max(0.0, start + written / byte_rate - time.time()))
