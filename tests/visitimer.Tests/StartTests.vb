@@ -26,4 +26,36 @@ Public Class StartTests
         Assert.Equal(Color.Red, main.piccircle.BackColor)
         Assert.NotNull(main.piccircle.Image)
     End Sub
+
+    <Fact>
+    Public Sub The_circle_is_drawn_plain_or_as_a_gradient()
+        Program.Settings.useimage = False
+        Dim plain = DirectCast(ShowMain().piccircle.Image, Bitmap)
+        Assert.Equal(Color.Yellow.ToArgb, plain.GetPixel(plain.Width \ 2, plain.Height \ 2).ToArgb)
+        Assert.Equal(Color.Yellow.ToArgb, plain.GetPixel(plain.Width \ 2, 12).ToArgb)
+        Program.Forms.vtimermain.Dispose()
+        Program.Settings.circlegradient = True
+        Dim gradient = DirectCast(ShowMain().piccircle.Image, Bitmap)
+        Dim edge As Color = gradient.GetPixel(gradient.Width \ 2, 12) ' near the edge: mostly the outer dark orange
+        Assert.True(edge.G < 200 AndAlso edge.B < 40, edge.ToString)
+        Assert.Equal(SystemColors.Control, Program.Forms.vtimermain.piccircle.BackColor)
+    End Sub
+
+    <Fact>
+    Public Sub A_picture_file_is_shown_in_ratio_and_one_that_cannot_load_falls_back_to_the_built_in_picture()
+        Dim file As String = IO.Path.GetTempFileName() & ".png"
+        Using red As New Bitmap(200, 100)
+            Graphics.FromImage(red).Clear(Color.Red)
+            red.Save(file, Imaging.ImageFormat.Png)
+        End Using
+        Program.Settings.picfile = file
+        Dim shown = ShowMain().piccircle.Image
+        Assert.Equal(2.0, shown.Width / shown.Height, 1)
+        Assert.Equal(Color.Red.ToArgb, DirectCast(shown, Bitmap).GetPixel(shown.Width \ 2, shown.Height \ 2).ToArgb)
+        Program.Forms.vtimermain.Dispose()
+        Program.Settings.picfile = file & ".gone"
+        Assert.NotNull(Answering(DialogResult.OK, Sub() ShowMain()))
+        Assert.Equal("", Program.Settings.picfile)
+        Assert.NotNull(Program.Forms.vtimermain.piccircle.Image)
+    End Sub
 End Class
