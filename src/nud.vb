@@ -5,10 +5,11 @@ Public Class nud
     Inherits NumericUpDown
 
     ' Typed digits count as soon as the value is read, as on Windows; Mono keeps them in the text
-    ' until the box loses focus, so Enter would start the timer with the old value.
+    ' until the box loses focus or takes Enter, and does not mark them as a user edit, so the
+    ' File menu would offer no preset for a time just typed.
     Public Shadows Property Value() As Decimal
         Get
-            If UserEdit Then ValidateEditText()
+            ValidateEditText()
             Return MyBase.Value
         End Get
         Set(ByVal value As Decimal)

@@ -150,9 +150,9 @@ Public Class vtimermain
         With My.Settings.timepresets
             .Clear() 'avoid duplicates
             ' Presets are rebuilt from the menu items, so additions and deletions made in the menu
-            ' are what gets saved.
+            ' are what gets saved, oldest first, as Load adds each one above the last.
             For Each presetout In mnufilepreset.DropDownItems
-                .Add(presetout.Text)
+                .Insert(0, presetout.Text)
             Next
         End With
         ' When the window is hidden to the tray its size and location are not those of the normal

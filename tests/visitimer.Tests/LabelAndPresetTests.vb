@@ -43,8 +43,9 @@ Public Class LabelAndPresetTests
         Dim right As New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0)
         Assert.Equal("Confirm Delete", Answering(DialogResult.Yes, Sub() Raise(main.mnufilepreset.DropDownItems(1), "OnMouseUp", right)))
         Assert.Equal({"00:07:00"}, Presets(main))
+        AddPreset(main, 0, 9)
         main.Close()
-        Assert.Equal({"00:07:00"}, Program.Settings.timepresets.Cast(Of String))
+        Assert.Equal({"00:07:00", "00:09:00"}, Program.Settings.timepresets.Cast(Of String)) ' oldest first
     End Sub
 
     <Fact>
@@ -53,6 +54,11 @@ Public Class LabelAndPresetTests
         main.FileToolStripMenuItem.ShowDropDown()
         Assert.False(main.addpreset.Enabled)
         main.FileToolStripMenuItem.HideDropDown()
+        main.nnudsec.Text = "5" ' typed, not yet left: it counts
+        main.FileToolStripMenuItem.ShowDropDown()
+        Assert.True(main.addpreset.Enabled)
+        main.FileToolStripMenuItem.HideDropDown()
+        main.nnudsec.Value = 0
         For m As Integer = 1 To 20
             AddPreset(main, 0, m)
         Next

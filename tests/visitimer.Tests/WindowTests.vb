@@ -57,8 +57,10 @@ Public Class WindowTests
         Dim main = ShowMain()
         main.Size = New Size(450, 480)
         main.Location = New Point(60, 70)
-        main.nnudmin.Value = 5
-        Answering(DialogResult.OK, Sub() main.addpreset.PerformClick())
+        For Each minutes In {5, 7}
+            main.nnudmin.Value = minutes
+            Answering(DialogResult.OK, Sub() main.addpreset.PerformClick())
+        Next
         main.txtlblinst.Text = "Tea"
         main.bttnlbl.PerformClick()
         main.ExitToolStripMenuItem.PerformClick()
@@ -69,7 +71,7 @@ Public Class WindowTests
         main = ShowMain()
         Assert.Equal(New Size(450, 480), main.Size)
         Assert.Equal(New Point(60, 70), main.Location)
-        Assert.Equal({"00:05:00"}, main.mnufilepreset.DropDownItems.Cast(Of ToolStripItem).Select(Function(i) i.Text))
+        Assert.Equal({"00:07:00", "00:05:00"}, main.mnufilepreset.DropDownItems.Cast(Of ToolStripItem).Select(Function(i) i.Text))
         Assert.Equal({"Tea"}, main.txtlblinst.Items.Cast(Of String))
         main.ExitToolStripMenuItem1.PerformClick()
         Assert.True(main.IsDisposed)
