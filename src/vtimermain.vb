@@ -358,7 +358,8 @@ Public Class vtimermain
             End If
             ' A timer hidden in the tray is brought back when it runs out.
             If Me.WindowState = FormWindowState.Minimized Then
-                ' The tray icon goes last: Mono shows a minimized window minimized, and Resize must not hide it.
+                ' The tray icon goes last: Mono shows a minimized window minimized, and Resize
+                ' must not hide it again.
                 Me.Show()
                 Me.WindowState = FormWindowState.Normal
                 tray.Visible = False
@@ -720,7 +721,8 @@ Public Class vtimermain
 
     Private Sub tray_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles tray.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Left Then
-            ' The tray icon goes last: Mono shows a minimized window minimized, and Resize must not hide it.
+            ' The tray icon goes last: Mono shows a minimized window minimized, and Resize
+            ' must not hide it again.
             Me.Show()
             Me.WindowState = FormWindowState.Normal
             tray.Visible = False
@@ -728,7 +730,8 @@ Public Class vtimermain
     End Sub
 
     Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
-        ' The tray icon goes last: Mono shows a minimized window minimized, and Resize must not hide it.
+        ' The tray icon goes last: Mono shows a minimized window minimized, and Resize
+        ' must not hide it again.
         Me.Show()
         Me.WindowState = FormWindowState.Normal
         tray.Visible = False
