@@ -35,4 +35,11 @@ Public Class picprev
     End Sub
     Friend WithEvents pb As System.Windows.Forms.PictureBox
 
+    ' The images dialog calls Close when the mouse leaves a picture and when the dialog closes.
+    ' Mono ignores Close on a form shown while a modal dialog runs, so the preview stayed on
+    ' screen; hiding it takes it away, and the next Show brings it back.
+    Public Shadows Sub Close()
+        Me.Hide()
+    End Sub
+
 End Class

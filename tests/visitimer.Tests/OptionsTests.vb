@@ -79,9 +79,9 @@ Public Class OptionsTests
         Assert.True(SoundStops())
     End Sub
 
-    Private count, withImage As Integer, marked As Boolean, preview As Size, chosen As Object
+    Private count, withImage As Integer, marked, previewLeft As Boolean, preview As Size, chosen As Object
 
-    ' As a person would in the picture dialog: looks, rests the mouse on the owl, picks it, OK.
+    ' As a person would in the picture dialog: looks, rests the mouse on the owl, moves off and back, picks it, OK.
     Private Sub PickOwl(d As Form)
         Dim dialog = DirectCast(d, images)
         Dim buttons = dialog.Panel1.Controls.Cast(Of RadioButton)()
@@ -91,6 +91,8 @@ Public Class OptionsTests
         Raise(dialog.owl, "OnMouseHover", EventArgs.Empty)
         preview = If(Program.Forms.picprev.Visible, Program.Forms.picprev.Size, New Size())
         Raise(dialog.owl, "OnMouseLeave", EventArgs.Empty)
+        previewLeft = Program.Forms.picprev.Visible
+        Raise(dialog.owl, "OnMouseHover", EventArgs.Empty)
         dialog.owl.PerformClick()
         dialog.OK_Button.PerformClick()
     End Sub
@@ -108,6 +110,9 @@ Public Class OptionsTests
         Assert.Equal(75, withImage)
         Assert.True(marked)
         Assert.Equal(New Size(128, 128), preview)
+        Assert.False(previewLeft)
+        Pump()
+        Assert.False(Program.Forms.picprev.Visible)
         Assert.Equal("owl", chosen)
         Assert.Equal("owl", Program.Settings.picimg)
     End Sub
