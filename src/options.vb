@@ -1,8 +1,8 @@
 Public Class options
 
     ''' <summary>
-    ''' These fields are working copies of the saved colours. They are edited while the dialog is
-    ''' open and written back to the settings only in OK_Button_Click.
+    ''' These fields are working copies of the saved colours. Load takes them from the settings
+    ''' again, they are edited while the dialog is open and written back only in OK_Button_Click.
     ''' </summary>
     Private bgcolor As Color = My.Settings.picbackcolor
     Private ccolor As Color = My.Settings.circlecolor
@@ -24,6 +24,9 @@ Public Class options
 
     Private Sub options_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         Dim thisset As My.MySettings = My.Settings
+        bgcolor = thisset.picbackcolor
+        ccolor = thisset.circlecolor
+        ocolor = thisset.outercirclecolor
 
         Me.chkontop.Checked = thisset.ontop
         Me.chkflash.Checked = thisset.flashbg
@@ -84,6 +87,10 @@ Public Class options
                 .Items.Add(New soundlist("Whistle", "whistle"))
                 .Items.Add(New soundlist("Door Bell", "doorbell"))
             End If
+            ' File entries from an earlier showing are dropped. Only the saved file is added again.
+            For i As Integer = .Items.Count - 1 To 0 Step -1
+                If (.Items(i).ToString() = "<File>") Then .Items.RemoveAt(i)
+            Next
 
             ' A built-in sound is matched by its resource key. If no key matches, nothing is
             ' selected.
@@ -107,6 +114,8 @@ Public Class options
         End With
 
         imgfname = My.Settings.picfile
+        ' A picture file that was moved or deleted gives way to the built-in picture.
+        If (Not IO.File.Exists(imgfname)) Then imgfname = ""
 
         ' use a built-in image for the picture box
         If (String.IsNullOrEmpty(imgfname)) Then
@@ -124,6 +133,7 @@ Public Class options
             Dim srcimage As Image = Image.FromFile(imgfname)
             ' The thumbnail is 128 x 128 to match the size of pbimg.
             Dim thumb As Image = srcimage.GetThumbnailImage(128, 128, Nothing, Nothing)
+            srcimage.Dispose()
             Me.pbimg.Image = thumb
         End If
 
@@ -281,15 +291,17 @@ Public Class options
 
             gPath.AddPie(circleRect, -90, 360)
             pgbrush = New System.Drawing.Drawing2D.PathGradientBrush(gPath)
-            pgbrush = New System.Drawing.Drawing2D.PathGradientBrush(gPath)
             pgbrush.CenterColor = ccolor
             ' ocolor fills the edge of the path and ccolor fills the centre.
             pgbrush.SurroundColors = {ocolor}
             pgbrush.CenterPoint = centerPoint
             gr.FillPie(pgbrush, circleRect, -90, 360)
+            pgbrush.Dispose()
+            gPath.Dispose()
         End If
 
-        ' A new bitmap is built on every call and replaces the previous preview.
+        ' A new bitmap is built on every call and replaces the previous preview, which is disposed.
+        If pbcircle.Image IsNot Nothing Then pbcircle.Image.Dispose()
         pbcircle.Image = mybitmap
         gr.Dispose()
     End Sub
@@ -313,6 +325,7 @@ Public Class options
             imgfname = openimage.FileName
             Dim srcimage As Image = Image.FromFile(imgfname)
             Dim thumb As Image = srcimage.GetThumbnailImage(128, 128, Nothing, Nothing)
+            srcimage.Dispose()
             Me.pbimg.Image = thumb
         End If
     End Sub

@@ -38,13 +38,23 @@ Public Class OptionsTests
     <Fact>
     Public Sub Options_Cancel_writes_nothing()
         Dim main = ShowMain()
-        ChooseEverything(main, Function(o) o.Cancel_Button)
+        Dim circle As Color = Program.Settings.circlecolor
+        ChooseEverything(main, Function(o)
+                                   Answering(Sub(c)
+                                                 o.ColorDialog1.Color = Color.Blue
+                                                 c.DialogResult = DialogResult.OK
+                                             End Sub, Sub() o.bttnselcirclecolor.PerformClick())
+                                   Return o.Cancel_Button
+                               End Function)
         Program.Settings.Reload()
         With Program.Settings
             Assert.Equal({"harp", "True", "False", "True", "True"},
                          {.asound, .loopsound.ToString, .flashbg.ToString, .useimage.ToString, .autohide.ToString})
         End With
         Assert.False(main.TopMost)
+        ' The cancelled colour is not brought back by the next opening's OK.
+        Answering(Sub(f) DirectCast(f, options).OK_Button.PerformClick(), Sub() main.OptionsToolStripMenuItem.PerformClick())
+        Assert.Equal(circle, Program.Settings.circlecolor)
     End Sub
 
     <Fact>
@@ -52,13 +62,17 @@ Public Class OptionsTests
         Dim file As String = Wav(1000, 800)
         Program.Settings.soundfromfile = True
         Program.Settings.asound = file
-        Dim shown As String = Nothing
-        Answering(Sub(f)
-                      Dim o = DirectCast(f, options)
-                      shown = o.comboSounds.Text
-                      o.OK_Button.PerformClick()
-                  End Sub, Sub() ShowMain().OptionsToolStripMenuItem.PerformClick())
+        Dim shown As String = Nothing, files As Integer
+        For opening As Integer = 1 To 2
+            Answering(Sub(f)
+                          Dim o = DirectCast(f, options)
+                          shown = o.comboSounds.Text
+                          files = o.comboSounds.Items.Cast(Of Object).Count(Function(s) s.ToString() = "<File>")
+                          o.OK_Button.PerformClick()
+                      End Sub, Sub() ShowMain().OptionsToolStripMenuItem.PerformClick())
+        Next
         Assert.Equal("<File>", shown)
+        Assert.Equal(1, files)
         Assert.True(Program.Settings.soundfromfile)
         Assert.Equal(file, Program.Settings.asound)
     End Sub
@@ -100,6 +114,7 @@ Public Class OptionsTests
     <Fact>
     Public Sub The_picture_dialog_shows_every_picture_marks_the_current_one_previews_and_hands_the_choice_on()
         Dim main = ShowMain()
+        Program.Settings.picfile = "/tmp/moved-away.png" ' a picture file that is gone
         Answering(Sub(f)
                       Dim o = DirectCast(f, options)
                       Answering(AddressOf PickOwl, Sub() o.bttnselbuiltin.PerformClick())
@@ -115,5 +130,6 @@ Public Class OptionsTests
         Assert.False(Program.Forms.picprev.Visible)
         Assert.Equal("owl", chosen)
         Assert.Equal("owl", Program.Settings.picimg)
+        Assert.Equal("", Program.Settings.picfile)
     End Sub
 End Class
