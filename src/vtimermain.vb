@@ -61,17 +61,19 @@ Public Class vtimermain
             Dim savedRectCenter As Point = New Point(piccircle.Width / 2, piccircle.Height / 2)
             savedPath.AddEllipse(clip_rect)
             defocusedBrush = New PathGradientBrush(savedPath)
-            defocusedBrush = New PathGradientBrush(savedPath)
             defocusedBrush.CenterColor = My.Settings.circlecolor
             defocusedBrush.SurroundColors = New Color() {My.Settings.outercirclecolor}
             defocusedBrush.CenterPoint = savedRectCenter
             g.FillEllipse(defocusedBrush, clip_rect)
-
+            defocusedBrush.Dispose()
+            savedPath.Dispose()
         End If
         ' The ellipse is drawn at the full box size, and the whole bitmap is then rescaled into
-        ' the square clip_size.
+        ' the square clip_size. The previous picture and the full-size bitmap are disposed.
+        If piccircle.Image IsNot Nothing Then piccircle.Image.Dispose()
         piccircle.Image = New Bitmap(stretched, clip_size)
         g.Dispose()
+        stretched.Dispose()
     End Sub
     Public Sub fixratio()
         Dim img As Image
@@ -110,6 +112,7 @@ Public Class vtimermain
         ' A Bitmap with a zero width or height throws. Resize calls this even while minimized,
         ' when the box can collapse.
         If new_size.Width > 0 And new_size.Height > 0 Then
+            If piccircle.Image IsNot Nothing Then piccircle.Image.Dispose()
             piccircle.Image = New Bitmap(img, new_size)
         End If
         ' The scaled copy has already been made, so the source can be disposed. Disposing it also
@@ -499,7 +502,9 @@ Public Class vtimermain
 
     Private Sub visitimermain_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         If Timer1.Enabled = True Then
-            piccircle.CreateGraphics.Clear(Me.BackColor)
+            Using g As Graphics = piccircle.CreateGraphics
+                g.Clear(Me.BackColor)
+            End Using
         Else
             piccircle.Refresh()
 
@@ -537,7 +542,9 @@ Public Class vtimermain
         nnudsec.Value = 0
         nnudmin.Value = 0
         nnudhour.Value = 0
-        piccircle.CreateGraphics.Clear(Me.BackColor)
+        Using g As Graphics = piccircle.CreateGraphics
+            g.Clear(Me.BackColor)
+        End Using
         piccircle.Invalidate()
         nnudsec.ReadOnly = False
         nnudmin.ReadOnly = False
