@@ -240,10 +240,11 @@ Public Class vtimermain
         ' This refuses to start with all spinners at zero or while already running. And binds
         ' tighter than Or, so the zero test is grouped first.
         If nnudsec.Value = 0 And nnudmin.Value = 0 And nnudhour.Value = 0 Or Timer1.Enabled = True Then Return
-        ' A resume after a pause keeps inc, startangle and newinc, so the sweep continues from
-        ' where it stopped. Only a fresh start resets them.
+        ' A resume after a pause keeps inc, startangle, newinc and tscount, so the sweep continues
+        ' from where it stopped. Only a fresh start resets them.
         If paused = False Then
             newinc = 360
+            tscount = 0
             ' GDI+ angles run clockwise from 3 o'clock, so -90 is 12 o'clock.
             startangle = -90
             ' inc is the sweep in degrees for one 100 ms tick. For example, 1 minute gives 600
@@ -265,6 +266,7 @@ Public Class vtimermain
     Dim newinc As Single
     Dim alarmTime As TimeSpan
     Dim esecs As Integer
+    Dim tscount As Integer
     Public alarmsound As System.IO.Stream
     Private ihold As Image
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
@@ -276,7 +278,6 @@ Public Class vtimermain
         ' far edge of the pie stays fixed at 12 o'clock while the near edge moves clockwise.
         startangle += inc
         newinc -= inc
-        Static tscount As Integer
         tscount += 1
         ' Timer1 keeps the default 100 ms interval, so ten ticks make one second. Only every tenth
         ' tick takes a second off the spinners, which hold the remaining time.
