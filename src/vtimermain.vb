@@ -50,23 +50,23 @@ Public Class vtimermain
         g.InterpolationMode = InterpolationMode.HighQualityBicubic
 
         If My.Settings.circlegradient = False Then
-            Dim [of] As New SolidBrush(My.Settings.circlecolor)
-            g.FillEllipse([of], clip_rect)
-            [of].Dispose()
+            Dim brush As New SolidBrush(My.Settings.circlecolor)
+            g.FillEllipse(brush, clip_rect)
+            brush.Dispose()
         Else
-            Dim defocusedBrush As PathGradientBrush
-            Dim savedPath As New GraphicsPath()
+            Dim gradientBrush As PathGradientBrush
+            Dim circlePath As New GraphicsPath()
             ' The gradient runs from circlecolor at the box centre to outercirclecolor at the
             ' ellipse edge.
-            Dim savedRectCenter As Point = New Point(piccircle.Width / 2, piccircle.Height / 2)
-            savedPath.AddEllipse(clip_rect)
-            defocusedBrush = New PathGradientBrush(savedPath)
-            defocusedBrush.CenterColor = My.Settings.circlecolor
-            defocusedBrush.SurroundColors = New Color() {My.Settings.outercirclecolor}
-            defocusedBrush.CenterPoint = savedRectCenter
-            g.FillEllipse(defocusedBrush, clip_rect)
-            defocusedBrush.Dispose()
-            savedPath.Dispose()
+            Dim boxCenter As Point = New Point(piccircle.Width / 2, piccircle.Height / 2)
+            circlePath.AddEllipse(clip_rect)
+            gradientBrush = New PathGradientBrush(circlePath)
+            gradientBrush.CenterColor = My.Settings.circlecolor
+            gradientBrush.SurroundColors = New Color() {My.Settings.outercirclecolor}
+            gradientBrush.CenterPoint = boxCenter
+            g.FillEllipse(gradientBrush, clip_rect)
+            gradientBrush.Dispose()
+            circlePath.Dispose()
         End If
         ' The ellipse is drawn at the full box size, and the whole bitmap is then rescaled into
         ' the square clip_size. The previous picture and the full-size bitmap are disposed.
@@ -224,13 +224,13 @@ Public Class vtimermain
             piccircle.BackColor = SystemColors.Control
             drawcircle()
         End If
-        Dim instel As String
+        Dim savedlabel As String
         If My.Settings.labels Is Nothing Then
             My.Settings.labels = New System.Collections.Specialized.StringCollection
         End If
 
-        For Each instel In My.Settings.labels
-            txtlblinst.Items.Add(instel)
+        For Each savedlabel In My.Settings.labels
+            txtlblinst.Items.Add(savedlabel)
 
         Next
 
@@ -473,7 +473,7 @@ Public Class vtimermain
             Dim g As Graphics = e.Graphics
 
             g.SmoothingMode = SmoothingMode.HighQuality
-            Dim [of] As New SolidBrush(Me.BackColor)
+            Dim brush As New SolidBrush(Me.BackColor)
 
             Dim x As Single = 0
             Dim y As Single = 0
@@ -484,15 +484,14 @@ Public Class vtimermain
 
 
                 Dim centerPoint As New PointF(x + (width / 2), y + (height / 2))
-                ' This value is the diagonal, not a radius, and it is used as the side of the
-                ' square. The pie therefore covers the corners of the box. For example, a 300 x
-                ' 400 box gives a 500 x 500 square centred on it.
-                Dim radius As Single = Math.Sqrt(Math.Pow(width, 2) + Math.Pow(height, 2))
+                ' The diagonal is used as the side of the square, so the pie covers the corners
+                ' of the box. For example, a 300 x 400 box gives a 500 x 500 square centred on it.
+                Dim diagonal As Single = Math.Sqrt(Math.Pow(width, 2) + Math.Pow(height, 2))
                 Dim bounded_rect As New Rectangle
-                bounded_rect = New Rectangle(centerPoint.X - (radius / 2), centerPoint.Y - (radius / 2), radius, radius)
+                bounded_rect = New Rectangle(centerPoint.X - (diagonal / 2), centerPoint.Y - (diagonal / 2), diagonal, diagonal)
 
-                g.FillPie([of], bounded_rect, startangle, newinc)
-                [of].Dispose()
+                g.FillPie(brush, bounded_rect, startangle, newinc)
+                brush.Dispose()
             End If
 
         End If
@@ -501,7 +500,7 @@ Public Class vtimermain
 
     End Sub
 
-    Private Sub visitimermain_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
+    Private Sub vtimermain_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         If Timer1.Enabled = True Then
             Using g As Graphics = piccircle.CreateGraphics
                 g.Clear(Me.BackColor)
