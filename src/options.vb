@@ -152,7 +152,7 @@ Public Class options
         ColorDialog1.CustomColors = {ColorTranslator.ToWin32(SystemColors.Control)}
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bttnselbuiltin.Click
+    Private Sub bttnselbuiltin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bttnselbuiltin.Click
         Dim dlgres As System.Windows.Forms.DialogResult = images.ShowDialog()
         If (dlgres = DialogResult.OK) Then
             ' Clearing the file name makes OK load the built-in resource named by pbimg.Tag.
@@ -263,8 +263,8 @@ Public Class options
     Private Function disclr(clr As Color) As Color
         ' This is the integer mean of R, G and B. For example, (255, 0, 0) gives 255 \ 3 = 85,
         ' which is grey (85, 85, 85).
-        Dim co As Integer = (CInt(clr.R) + CInt(clr.G) + CInt(clr.B)) \ 3
-        Return Color.FromArgb(co, co, co)
+        Dim grey As Integer = (CInt(clr.R) + CInt(clr.G) + CInt(clr.B)) \ 3
+        Return Color.FromArgb(grey, grey, grey)
     End Function
 
     Private Sub drawcircle()
@@ -338,7 +338,7 @@ Public Class options
         rbttnusecircle.PerformClick()
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         openimage.Filter = "Wav Files|*.wav"
         Dim res As DialogResult = openimage.ShowDialog()
         If (res = DialogResult.OK) Then
