@@ -23,24 +23,23 @@ Public Class options
     End Sub
 
     Private Sub options_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
-        Dim thisset As My.MySettings = My.Settings
-        bgcolor = thisset.picbackcolor
-        ccolor = thisset.circlecolor
-        ocolor = thisset.outercirclecolor
+        bgcolor = My.Settings.picbackcolor
+        ccolor = My.Settings.circlecolor
+        ocolor = My.Settings.outercirclecolor
 
-        Me.chkontop.Checked = thisset.ontop
-        Me.chkflash.Checked = thisset.flashbg
-        Me.chkratio.Checked = thisset.maintainratio
+        Me.chkontop.Checked = My.Settings.ontop
+        Me.chkflash.Checked = My.Settings.flashbg
+        Me.chkratio.Checked = My.Settings.maintainratio
 
-        Me.chkgrad.Checked = thisset.circlegradient
-        Me.bttnseccolor.Enabled = thisset.circlegradient
+        Me.chkgrad.Checked = My.Settings.circlegradient
+        Me.bttnseccolor.Enabled = My.Settings.circlegradient
 
-        Me.chkloop.Checked = thisset.loopsound
+        Me.chkloop.Checked = My.Settings.loopsound
 
-        Me.pbimg.BackColor = thisset.picbackcolor
-        Me.pbimg.Tag = thisset.picimg
+        Me.pbimg.BackColor = My.Settings.picbackcolor
+        Me.pbimg.Tag = My.Settings.picimg
 
-        Me.chkautohide.Checked = thisset.autohide
+        Me.chkautohide.Checked = My.Settings.autohide
 
         With Me.comboSounds
             ' The list is filled only while it is empty, so showing the same form again does not
@@ -98,10 +97,9 @@ Public Class options
 
                 Dim asoundfile As String = My.Settings.asound
 
-                For Each itm As Object In .Items
-                    Dim currentsound As soundlist = CType(itm, soundlist)
+                For Each currentsound As soundlist In .Items
                     If (currentsound.ItemData = asoundfile) Then
-                        .SelectedItem = itm
+                        .SelectedItem = currentsound
                         Exit For
                     End If
                 Next
@@ -119,7 +117,7 @@ Public Class options
 
         ' use a built-in image for the picture box
         If (String.IsNullOrEmpty(imgfname)) Then
-            Dim img As String = thisset.picimg
+            Dim img As String = My.Settings.picimg
 
             ' A built-in picture is found by matching a radio button's name in the images dialog
             ' against the saved picimg value.
@@ -140,7 +138,7 @@ Public Class options
         ' The circle bitmap must exist before PerformClick, because pbcircle_Paint draws
         ' Me.pbcircle.Image when the circle is not selected.
         Me.drawcircle()
-        If (thisset.useimage) Then
+        If (My.Settings.useimage) Then
             ' PerformClick checks the radio button and runs its Click handler, which enables the
             ' matching panel.
             Me.rbttnuseimage.PerformClick()
@@ -396,7 +394,7 @@ Public Class options
 
             If (.useimage) Then
                 If (String.IsNullOrEmpty(imgfname)) Then
-                    vtimermain.piccircle.Image = CType(My.Resources.ResourceManager.GetObject(.picimg), Image)
+                    vtimermain.piccircle.Image = My.Resources.ResourceManager.GetObject(.picimg)
                 Else
                     vtimermain.piccircle.Image = Image.FromFile(imgfname)
                 End If

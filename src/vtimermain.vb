@@ -17,8 +17,7 @@ Public Class vtimermain
         ' corners. For example, a 3 x 4 rectangle gives a circle 5 across.
         Dim r As Single = Math.Sqrt((rect.Width ^ 2) + (rect.Height ^ 2))
 
-        Dim bounding_rect As New RectangleF
-        bounding_rect = New RectangleF(c.X - (r / 2), c.Y - (r / 2), r, r)
+        Dim bounding_rect As New RectangleF(c.X - (r / 2), c.Y - (r / 2), r, r)
 
         'draw the bounding circle
         g.DrawEllipse(Pens.Black, bounding_rect)
@@ -282,14 +281,12 @@ Public Class vtimermain
         ' Timer1 keeps the default 100 ms interval, so ten ticks make one second. Only every tenth
         ' tick takes a second off the spinners, which hold the remaining time.
         If tscount = 10 Then
-            Dim esecs As Integer
             Dim alarmTime As TimeSpan
             tscount = 0
             ' The five-argument TimeSpan is days, hours, minutes, seconds, milliseconds, so days
             ' stay 0 and hours up to the spinner maximum of 44000 go into the hours field.
             alarmTime = New TimeSpan(0, Convert.ToInt32(nnudhour.Value), Convert.ToInt32(nnudmin.Value), Convert.ToInt32(nnudsec.Value), 0)
             alarmTime = alarmTime.Subtract(TimeSpan.FromSeconds(1))
-            esecs = alarmTime.Seconds
             ' Subtracting from 0:00:00 gives a negative span with Seconds of -1, so the spinners
             ' are never written below zero.
             If alarmTime.Seconds >= 0 Then
@@ -394,7 +391,6 @@ Public Class vtimermain
             Return
         End If
         IsDragging = False
-        Dim tp As New Color()
         If e.Button = Windows.Forms.MouseButtons.Middle Then
             If invisible = False Then
                 mnuhidewin.Text = "Show window"
@@ -413,7 +409,7 @@ Public Class vtimermain
                 invisible = False
                 If My.Settings.useimage = True Then piccircle.BackColor = My.Settings.picbackcolor
 
-                Me.TransparencyKey = tp
+                Me.TransparencyKey = Color.Empty
                 Me.FormBorderStyle = Windows.Forms.FormBorderStyle.Sizable
                 Me.MenuStrip1.Visible = True
                 Me.piccircle.BorderStyle = Windows.Forms.BorderStyle.FixedSingle
@@ -487,8 +483,7 @@ Public Class vtimermain
                 ' The diagonal is used as the side of the square, so the pie covers the corners
                 ' of the box. For example, a 300 x 400 box gives a 500 x 500 square centred on it.
                 Dim diagonal As Single = Math.Sqrt(Math.Pow(width, 2) + Math.Pow(height, 2))
-                Dim bounded_rect As New Rectangle
-                bounded_rect = New Rectangle(centerPoint.X - (diagonal / 2), centerPoint.Y - (diagonal / 2), diagonal, diagonal)
+                Dim bounded_rect As New Rectangle(centerPoint.X - (diagonal / 2), centerPoint.Y - (diagonal / 2), diagonal, diagonal)
 
                 g.FillPie(brush, bounded_rect, startangle, newinc)
                 brush.Dispose()
