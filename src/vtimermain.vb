@@ -168,15 +168,15 @@ Public Class vtimermain
     Private Sub vtimermain_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         ' KeyPreview is on, so the form sees Space, Enter and Esc before the focused control does.
         Select Case Asc(e.KeyChar)
-            Case 32
+            Case Keys.Space
                 tsbalarmoff.PerformClick()
-            Case 13
+            Case Keys.Enter
                 If Timer1.Enabled = False Then
                     tsbstart.PerformClick()
                 Else
                     tsbpause.PerformClick()
                 End If
-            Case 27
+            Case Keys.Escape
                 tsbstop.PerformClick()
         End Select
 
